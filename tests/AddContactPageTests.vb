@@ -4,7 +4,7 @@ Public Class AddContactPageTests
 
     Private Const BrowserAgent As String = "Mozilla/5.0 (X11; Linux x86_64) AppleWebKit/537.36 (KHTML, like Gecko) Chrome/120.0 Safari/537.36"
     Private ReadOnly Site As String = If(Environment.GetEnvironmentVariable("SITE_URL"), "http://127.0.0.1:8080")
-    Private ReadOnly Database As String = If(Environment.GetEnvironmentVariable("DATABASE"), "Host=127.0.0.1;Port=5432;Database=addressbook;Username=addressbook;Password=addressbook")
+    Private Const Database As String = "Host=127.0.0.1;Port=5432;Database=addressbook;Username=addressbook;Password=addressbook"
     Private ReadOnly Client As HttpClient
 
     Public Sub New()

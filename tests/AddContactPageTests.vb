@@ -19,8 +19,10 @@ Public Class AddContactPageTests
         Return Client.GetStringAsync("/addressbook/add.aspx?ContactType=" & ContactType).Result
     End Function
 
-    ' Posts the form back as a browser does: the page's hidden fields with the fields given.
+    ' Posts the form back as a browser does: the page's hidden fields and Notes textarea with the fields given.
     Private Function PostBack(Page As String, ContactType As String, Fields As Dictionary(Of String, String)) As HttpResponseMessage
+        Dim Notes As Match = Regex.Match(Page, "<textarea[^>]*name=""Notes""[^>]*>(?:\r?\n)?([^<]*)</textarea>")
+        If Not Fields.ContainsKey("Notes") Then Fields("Notes") = WebUtility.HtmlDecode(Notes.Groups(1).Value)
         For Each Hidden As Match In Regex.Matches(Page, "<input type=""hidden"" name=""([^""]+)"" id=""[^""]*"" value=""([^""]*)""")
             If Not Fields.ContainsKey(Hidden.Groups(1).Value) Then Fields(Hidden.Groups(1).Value) = WebUtility.HtmlDecode(Hidden.Groups(2).Value)
         Next
@@ -120,6 +122,7 @@ Public Class AddContactPageTests
 
         Assert.Equal("/addressbook/default.aspx?contacttype=Global", Response.Headers.Location.OriginalString)
         Dim Stored As String() = Assert.Single(StoredContacts(FirstName))
+        Assert.Equal("", Stored(11))
         Assert.Equal({"Global", ""}, Stored.Skip(13))
     End Sub
 

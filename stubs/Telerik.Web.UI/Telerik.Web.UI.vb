@@ -1,7 +1,8 @@
 ' Stand-in for Telerik UI for ASP.NET AJAX (Telerik.Web.UI), which no registry here serves.
 ' It holds only the members that the page uses. The tab strip renders its tabs' text and the
 ' multipage its selected page view; the ajax manager keeps its settings and makes no partial
-' updates, so every button does a full postback.
+' updates, so every button does a full postback. The multipage and its page views leave the writer's
+' indent as they found it inside their div, since a textarea in them would take the indent into its text.
 
 Namespace Telerik.Web.UI
 
@@ -76,7 +77,9 @@ Namespace Telerik.Web.UI
         End Sub
 
         Protected Overrides Sub RenderContents(writer As HtmlTextWriter)
+            writer.Indent -= 1
             Controls.OfType(Of RadPageView)().ElementAt(SelectedIndex).RenderControl(writer)
+            writer.Indent += 1
         End Sub
     End Class
 
@@ -86,6 +89,12 @@ Namespace Telerik.Web.UI
 
         Public Sub New()
             MyBase.New(HtmlTextWriterTag.Div)
+        End Sub
+
+        Protected Overrides Sub RenderContents(writer As HtmlTextWriter)
+            writer.Indent -= 1
+            MyBase.RenderContents(writer)
+            writer.Indent += 1
         End Sub
     End Class
 

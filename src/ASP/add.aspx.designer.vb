@@ -250,7 +250,7 @@ Public Class addressbook_add_aspx
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "RadTabStrip1"
         ctrl.Orientation = Telerik.Web.UI.TabStripOrientation.HorizontalTop
-        ctrl.SelectedIndex = 1
+        ctrl.SelectedIndex = 0
         ctrl.MultiPageID = "RadMultiPage1"
         ctrl.Skin = "Metro"
         ctrl.CausesValidation = False

@@ -148,8 +148,7 @@ Public Class addressbook_add_aspx
 
     <DebuggerNonUserCode()>
     Private Sub __BuildControl__control11(ByVal __ctrl As Telerik.Web.UI.AjaxUpdatedControlsCollection)
-        Dim updated As Telerik.Web.UI.AjaxUpdatedControl = Me.__BuildControl__control12()
-        __ctrl.Add(updated)
+        __ctrl.Add(Me.__BuildControl__control12())
     End Sub
 
     <DebuggerNonUserCode()>
@@ -170,8 +169,7 @@ Public Class addressbook_add_aspx
 
     <DebuggerNonUserCode()>
     Private Sub __BuildControl__control14(ByVal __ctrl As Telerik.Web.UI.AjaxUpdatedControlsCollection)
-        Dim updated As Telerik.Web.UI.AjaxUpdatedControl = Me.__BuildControl__control15()
-        __ctrl.Add(updated)
+        __ctrl.Add(Me.__BuildControl__control15())
     End Sub
 
     <DebuggerNonUserCode()>
@@ -184,10 +182,8 @@ Public Class addressbook_add_aspx
 
     <DebuggerNonUserCode()>
     Private Sub __BuildControl__control9(ByVal __ctrl As Telerik.Web.UI.AjaxSettingsCollection)
-        Dim saveSetting As Telerik.Web.UI.AjaxSetting = Me.__BuildControl__control10()
-        __ctrl.Add(saveSetting)
-        Dim visibilitySetting As Telerik.Web.UI.AjaxSetting = Me.__BuildControl__control13()
-        __ctrl.Add(visibilitySetting)
+        __ctrl.Add(Me.__BuildControl__control10())
+        __ctrl.Add(Me.__BuildControl__control13())
     End Sub
 
     <DebuggerNonUserCode()>
@@ -239,8 +235,7 @@ Public Class addressbook_add_aspx
 
     <DebuggerNonUserCode()>
     Private Sub __BuildControl__control18(ByVal __ctrl As Telerik.Web.UI.RadTabCollection)
-        Dim tab As Telerik.Web.UI.RadTab = Me.__BuildControl__control19()
-        __ctrl.Add(tab)
+        __ctrl.Add(Me.__BuildControl__control19())
     End Sub
 
     <DebuggerNonUserCode()>
@@ -786,10 +781,8 @@ Public Class addressbook_add_aspx
 
     <DebuggerNonUserCode()>
     Private Sub __BuildControl__control49(ByVal __ctrl As ListItemCollection)
-        Dim personalItem As ListItem = Me.__BuildControl__control50()
-        __ctrl.Add(personalItem)
-        Dim globalItem As ListItem = Me.__BuildControl__control51()
-        __ctrl.Add(globalItem)
+        __ctrl.Add(Me.__BuildControl__control50())
+        __ctrl.Add(Me.__BuildControl__control51())
     End Sub
 
     <DebuggerNonUserCode()>

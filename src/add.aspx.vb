@@ -29,8 +29,7 @@ Partial Class addressbook_add
     End Sub
 
     Private Sub CancelButton_Click(sender As Object, e As EventArgs) Handles CancelButton.Click
-        Dim ContactType As String = Request.QueryString("ContactType")
-        Response.Redirect("default.aspx?contacttype=" & ContactType)
+        Response.Redirect("default.aspx?contacttype=" & Request.QueryString("ContactType"))
     End Sub
 
     Protected Sub VisibilityButton_Click(sender As Object, e As ImageClickEventArgs) Handles VisibilityButton.Click
@@ -55,8 +54,7 @@ Partial Class addressbook_add
 
         Passwordstate.AddressBook.AddAddressBookContact(FirstName.Text, Surname.Text, EmailAddress.Text, Company.Text, BusinessPhone.Text, PersonalPhone.Text, Street.Text, City.Text, State.Text, Zipcode.Text, Country.Text, Notes.Text, Passphrase.Text, ContactType.SelectedValue, GlobalContact)
 
-        Dim ReturnContactType As String = Request.QueryString("ContactType")
-        Response.Redirect("default.aspx?contacttype=" & ReturnContactType)
+        Response.Redirect("default.aspx?contacttype=" & Request.QueryString("ContactType"))
 
     End Sub
 

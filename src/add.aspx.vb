@@ -47,12 +47,12 @@ Partial Class addressbook_add
 
     Private Sub SaveButton_Click(sender As Object, e As EventArgs) Handles SaveButton.Click
 
-        Dim GlobalContact As String = ""
+        Dim OwnerUserID As String = ""
         If ContactType.SelectedValue <> "Global" Then
-            GlobalContact = Session("UserID")
+            OwnerUserID = Session("UserID")
         End If
 
-        Passwordstate.AddressBook.AddAddressBookContact(FirstName.Text, Surname.Text, EmailAddress.Text, Company.Text, BusinessPhone.Text, PersonalPhone.Text, Street.Text, City.Text, State.Text, Zipcode.Text, Country.Text, Notes.Text, Passphrase.Text, ContactType.SelectedValue, GlobalContact)
+        Passwordstate.AddressBook.AddAddressBookContact(FirstName.Text, Surname.Text, EmailAddress.Text, Company.Text, BusinessPhone.Text, PersonalPhone.Text, Street.Text, City.Text, State.Text, Zipcode.Text, Country.Text, Notes.Text, Passphrase.Text, ContactType.SelectedValue, OwnerUserID)
 
         Response.Redirect("default.aspx?contacttype=" & Request.QueryString("ContactType"))
 
